@@ -10,6 +10,11 @@ Module Module1
         If (s.Length > 1) Then
             strFile = s(1).Replace("""", "")
         End If
+        ' "-create" writes the example run_config.xml instead of running.
+        If (String.Compare(strFile, "-create", True) = 0) Then
+            CreateRunFile()
+            Return
+        End If
         RunFromFile(strFile)
     End Sub
 
@@ -23,7 +28,8 @@ Module Module1
         config.EcosimTimeSeriesIndex = 1
         config.RunYears = 15
 
-        Dim f As StreamWriter = New StreamWriter("run_config.xml")
+        ' ToXML declares UTF-16, so the file is written in UTF-16 for RunFromFile to load it.
+        Dim f As StreamWriter = New StreamWriter("run_config.xml", False, System.Text.Encoding.Unicode)
         f.WriteLine(cRunConfiguration.ToXML(config))
         f.Flush()
         f.Close()
@@ -122,7 +128,7 @@ Module Module1
                             ' The scenario is closed before the model is closed.
                             core.CloseEcosimScenario()
                         Else
-                            output.WriteLine("Ecosim scenario " & CStr(cfg.EcosimIndex) & " did not load`")
+                            output.WriteLine("Ecosim scenario " & CStr(cfg.EcosimIndex) & " did not load")
                         End If
                     Else
                         output.WriteLine("Ecosim scenario " & CStr(cfg.EcosimIndex) & " out of range [1, " & core.nEcosimScenarios & "]")
