@@ -357,6 +357,7 @@ Namespace EwECore
                     Return False
                 End If
                 Dim astrValues As String() = effort.Values.Split(CType(Nothing, Char()), StringSplitOptions.RemoveEmptyEntries)
+                ' An empty series is refused as a value that is not a number.
                 If (astrValues.Length = 0) Then astrValues = {effort.Values}
                 Dim adValues(astrValues.Length - 1) As Double
                 For i As Integer = 0 To astrValues.Length - 1
