@@ -38,6 +38,15 @@ Public Class CoreTests
         Assert.Equal((0.6 * dTLHerring + 1 * 1) / 1.6, core.EcopathStats.MeanTrophicLevelCatch, 9)
     End Sub
 
+    <Fact>
+    Public Sub EcopathAcceptsAnEEOfOneThatRoundsAboveIt()
+        ' A catch of 2.1 takes all of Herring's production, 0.7 * 3: its EE is 1, a hair above in Double.
+        Dim xModel As XElement = WithGroupValue(WithGroupValue(WithGroupValue(TinyBay(), "Herring", "biomass", "0.7"), "Herring", "pb", "3"), "Herring", "ee", Nothing)
+        xModel.<fleet>.<catch>(0).Value = "2.1"
+
+        Assert.True(LoadedCore(xModel).RunEcoPath())
+    End Sub
+
     <Theory>
     <InlineData("Phytoplankton", "biomass", "0.01", "EE of group Phytoplankton")>
     <InlineData("Herring", "ee", Nothing, "Group Herring must leave out exactly one")>

@@ -242,8 +242,9 @@ Namespace EwECore
                     Return False
                 End If
             Next
+            ' Rounding may put an EE of exactly 0 or 1 a hair outside, so the bounds allow for it.
             For iGroup As Integer = 0 To n - 1
-                If (m_adEE(iGroup) < 0 Or m_adEE(iGroup) > 1) Then
+                If (m_adEE(iGroup) < -0.000000001 Or m_adEE(iGroup) > 1.000000001) Then
                     cLog.Write(String.Format(CoreMessages.ECOPATH_INVALIDMODEL_EE, lGroups(iGroup).Name, m_adEE(iGroup)))
                     Return False
                 End If
