@@ -26,22 +26,22 @@ Public Class cRunConfiguration
     ''' Returns Nothing for blank input or when the XML does not deserialize. Errors are logged,
     ''' not thrown.
     ''' </summary>
-    Public Shared Function FromXML(ByVal strModel As String) As cRunConfiguration
+    Public Shared Function FromXML(ByVal strXML As String) As cRunConfiguration
         Dim r As StringReader
         Dim s As XmlSerializer
 
-        If String.IsNullOrWhiteSpace(strModel) Then
+        If String.IsNullOrWhiteSpace(strXML) Then
             Return Nothing
         End If
 
-        r = New StringReader(strModel)
+        r = New StringReader(strXML)
 
         s = New XmlSerializer(GetType(cRunConfiguration))
         FromXML = Nothing
         Try
             FromXML = CType(s.Deserialize(r), cRunConfiguration)
         Catch ex As Exception
-            EwEUtils.Core.cLog.Write(ex, "cEcobaseModelParameters.FromXML")
+            EwEUtils.Core.cLog.Write(ex, "cRunConfiguration.FromXML")
         End Try
 
     End Function
