@@ -4,11 +4,11 @@ Imports System.Xml
 Module Module1
 
     Sub Main()
-        ' Element 0 is the executable path, so s(1) is the first user argument.
-        Dim s As String() = Environment.GetCommandLineArgs()
+        ' Element 0 is the executable path, so astrArgs(1) is the first user argument.
+        Dim astrArgs As String() = Environment.GetCommandLineArgs()
         Dim strFile As String = "run_config.xml"
-        If (s.Length > 1) Then
-            strFile = s(1).Replace("""", "")
+        If (astrArgs.Length > 1) Then
+            strFile = astrArgs(1).Replace("""", "")
         End If
         ' "-create" writes the example run_config.xml instead of running.
         If (String.Compare(strFile, "-create", True) = 0) Then
